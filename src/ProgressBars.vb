@@ -4,6 +4,7 @@ Partial Public Class ProgressBars
    Private lbl As Label
    Public Sub New()
       MyBase.New()
+      InitializeComponent()
       Me.Size = New Size(500, 300)
 
       Dim btn As Button = New Button

@@ -55,14 +55,19 @@ Public Class FrmMainTests
         Return c.R < 20 AndAlso c.G < 20 AndAlso c.B < 20
     End Function
 
-    ' Whether a pixel within two of (x,y) passes the test: one-pixel lines may fall half a pixel aside.
-    Private Shared Function Perto(ByVal Bmp As Bitmap, ByVal x As Integer, ByVal y As Integer, ByVal teste As Func(Of Color, Boolean)) As Boolean
-        For dx = -2 To 2
-            For dy = -2 To 2
-                If teste(Bmp.GetPixel(x + dx, y + dy)) Then Return True
+    ' Whether some pixel in Area passes the test.
+    Private Shared Function Algum(ByVal Bmp As Bitmap, ByVal Area As Rectangle, ByVal teste As Func(Of Color, Boolean)) As Boolean
+        For x = Area.Left To Area.Right - 1
+            For y = Area.Top To Area.Bottom - 1
+                If teste(Bmp.GetPixel(x, y)) Then Return True
             Next
         Next
         Return False
+    End Function
+
+    ' Whether a pixel within two of (x,y) passes the test: one-pixel lines may fall half a pixel aside.
+    Private Shared Function Perto(ByVal Bmp As Bitmap, ByVal x As Integer, ByVal y As Integer, ByVal teste As Func(Of Color, Boolean)) As Boolean
+        Return Algum(Bmp, New Rectangle(x - 2, y - 2, 5, 5), teste)
     End Function
 
     ' Clicks tool-strip button nome, which opens a modal dialog of type T, and runs acao on it
@@ -141,19 +146,8 @@ Public Class FrmMainTests
         Clicar("BtnDrawString")
         Dim Bmp = Tela()
         ' The first string, 10 points at (20,20), and the ninth, 50 points at (100,380).
-        Dim Primeira = False, Ultima = False
-        For x = 20 To 90
-            For y = 20 To 36
-                Primeira = Primeira OrElse Azul(Bmp.GetPixel(x, y))
-            Next
-        Next
-        For x = 100 To 400
-            For y = 380 To 450
-                Ultima = Ultima OrElse Azul(Bmp.GetPixel(x, y))
-            Next
-        Next
-        Assert.True(Primeira)
-        Assert.True(Ultima)
+        Assert.True(Algum(Bmp, New Rectangle(20, 20, 70, 16), AddressOf Azul))
+        Assert.True(Algum(Bmp, New Rectangle(100, 380, 300, 70), AddressOf Azul))
     End Sub
 
     <Fact>
@@ -187,14 +181,7 @@ Public Class FrmMainTests
         Assert.True(Azul(Bmp.GetPixel(85, 418)))
         ' The white captions beside the fills.
         For Each Y In {70, 200, 330, 460}
-            Dim Branco = False
-            For x = 200 To 300
-                For dy = 0 To 15
-                    Dim C = Bmp.GetPixel(x, Y + dy)
-                    Branco = Branco OrElse (C.R > 200 AndAlso C.G > 200 AndAlso C.B > 200)
-                Next
-            Next
-            Assert.True(Branco, Y.ToString())
+            Assert.True(Algum(Bmp, New Rectangle(200, Y, 100, 16), Function(c) c.R > 200 AndAlso c.G > 200 AndAlso c.B > 200), Y.ToString())
         Next
     End Sub
 

@@ -71,8 +71,8 @@ Public Class FrmMainTests
     End Function
 
     ' Clicks tool-strip button nome, which opens a modal dialog of type T, and runs acao on it
-    ' while it is open; returns the dialog once it has closed.
-    Private Function NoDialogo(Of T As Form)(ByVal nome As String, ByVal acao As Action(Of T)) As T
+    ' while it is open; the dialog must have closed when the click returns.
+    Private Sub NoDialogo(Of T As Form)(ByVal nome As String, ByVal acao As Action(Of T))
         Dim Dialogo As T = Nothing
         Dim Erro As Exception = Nothing
         Dim Relogio As New Timer With {.Interval = 500}
@@ -95,8 +95,7 @@ Public Class FrmMainTests
         If Erro IsNot Nothing Then Throw Erro
         Assert.NotNull(Dialogo)
         Assert.False(Dialogo.Visible)
-        Return Dialogo
-    End Function
+    End Sub
 
     <Fact>
     Public Sub DesenharLinhasChegaAosQuatroCantos()

@@ -14,6 +14,7 @@ Public Class FrmMain
 
 
         ' Drawing done through CreateGraphics is not kept, so any repaint erases it.
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics() 'Cria o objeto Graphics
         ' Refresh repaints the panel in its black BackColor, which clears earlier drawings.
         Panel3.Refresh() 'Limpa o painel
@@ -48,6 +49,7 @@ Public Class FrmMain
 
     Private Sub BtnCirculos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCirculos.Click
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         Panel3.Refresh() 'Limpa o painel
 
@@ -75,6 +77,7 @@ Public Class FrmMain
 
         Dim x2, y2, j As Integer
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics() 'Cria o objeto Graphics
         Panel3.Refresh() 'Limpa o painel
 
@@ -104,6 +107,7 @@ Public Class FrmMain
         X2 = 200
         Y2 = 100
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         Panel3.Refresh() 'Limpa o painel
 
@@ -137,7 +141,9 @@ Public Class FrmMain
         Panel3.Refresh()
 
         For Count = 1 To 9
+            F.Dispose()
             F = New Font("Verdana", NSize)
+            GraphicsObj?.Dispose()
             GraphicsObj = Panel3.CreateGraphics()
             GraphicsObj.DrawString("Lanvevio", F, Brushes.Blue, X, Y)
             X = X + 10
@@ -149,6 +155,7 @@ Public Class FrmMain
             Application.DoEvents()
 
         Next
+        F.Dispose()
 
     End Sub
 #End Region
@@ -164,9 +171,12 @@ Public Class FrmMain
 
         Panel3.Refresh()
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         GraphicsObj.FillRectangle(SolidBrushObj, RectangleObj)
         GraphicsObj.DrawString("Um retângulo preenchido com uma cor azul.", Fnt, Brushes.Blue, 20, 400) 'Desenha a Tring
+        SolidBrushObj.Dispose()
+        Fnt.Dispose()
     End Sub
 
     Private Sub BtnGradiente_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGradiente.Click
@@ -180,17 +190,21 @@ Public Class FrmMain
 
         Panel3.Refresh()
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         ' The gradient is anchored to RectangleObj and repeats outside it, so lower fills start
         ' partway through it. At y=390 the fill begins 80 of 100 pixels in.
         GraphicsObj.FillRectangle(LinearGradientBrush1, 10, 10, 150, 100)
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         GraphicsObj.FillRectangle(LinearGradientBrush2, 10, 130, 150, 100)
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         GraphicsObj.FillRectangle(LinearGradientBrush3, 10, 260, 150, 100)
 
+        GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics()
         GraphicsObj.FillRectangle(LinearGradientBrush4, 10, 390, 150, 100)
 
@@ -199,6 +213,11 @@ Public Class FrmMain
         GraphicsObj.DrawString("Gradiente Linear Diagonal frontal.", Fnt, Brushes.White, 200, 200) 'Desenha a Tring
         GraphicsObj.DrawString("Gradiente Linear Horizontal.", Fnt, Brushes.White, 200, 330) 'Desenha a Tring
         GraphicsObj.DrawString("Gradiente Linear Vertical.", Fnt, Brushes.White, 200, 460) 'Desenha a Tring
+        LinearGradientBrush1.Dispose()
+        LinearGradientBrush2.Dispose()
+        LinearGradientBrush3.Dispose()
+        LinearGradientBrush4.Dispose()
+        Fnt.Dispose()
 
     End Sub
     Private Sub TlStrClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TlStrClear.Click

@@ -1,6 +1,5 @@
 Module Module1
    Sub EsperaUmPouco(ByVal dblSecs As Double)
-      Now.AddSeconds(0.0000115740740740741)
       Dim newTime As Date = Now.AddSeconds(0.0000115740740740741).AddSeconds(dblSecs)
       ' Pumps messages until the deadline passes; zero or negative seconds return almost at once.
       Do While DateTime.Compare(Now, newTime) <= 0

@@ -164,7 +164,7 @@ Public Class FrmMain
 #Region "Código do ToolStrip"
 
 
-    Private Sub BtnPreencher_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPreencher.Click
+    Private Sub BtnPreencher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPreencher.Click
         Dim SolidBrushObj As New SolidBrush(Color.Blue)
         Dim RectangleObj As New Rectangle(100, 200, 300, 100)
         Dim Fnt As New Font("Verdana", 15)
@@ -179,7 +179,7 @@ Public Class FrmMain
         Fnt.Dispose()
     End Sub
 
-    Private Sub BtnGradiente_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGradiente.Click
+    Private Sub BtnGradiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGradiente.Click
 
         Dim RectangleObj As New Rectangle(10, 10, 150, 100)
         Dim LinearGradientBrush1 As New LinearGradientBrush(RectangleObj, Color.Blue, Color.Yellow, LinearGradientMode.BackwardDiagonal)

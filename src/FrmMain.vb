@@ -75,25 +75,25 @@ Public Class FrmMain
 
     Private Sub BtnRetangulos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRetangulos.Click
 
-        Dim x2, y2, j As Integer
+        Dim rectHeight, halfWidth, rectWidth As Integer
 
         GraphicsObj?.Dispose()
         GraphicsObj = Panel3.CreateGraphics() 'Cria o objeto Graphics
         Panel3.Refresh() 'Limpa o painel
 
-        j = 12
-        x2 = 6
-        y2 = 6
-        Dim Y1 = 3
+        rectWidth = 12
+        rectHeight = 6
+        halfWidth = 6
+        Dim halfHeight = 3
 
         For Y = 1 To 40
             ' All rectangles share the centre (265,265). For example, step 40 draws 480x240 at
             ' (25,145).
-            GraphicsObj.DrawRectangle(Pens.Blue, 265 - y2, 265 - Y1, j, x2)
-            y2 = y2 + 6
-            Y1 = Y1 + 3
-            j = j + 12
-            x2 = x2 + 6
+            GraphicsObj.DrawRectangle(Pens.Blue, 265 - halfWidth, 265 - halfHeight, rectWidth, rectHeight)
+            halfWidth = halfWidth + 6
+            halfHeight = halfHeight + 3
+            rectWidth = rectWidth + 12
+            rectHeight = rectHeight + 6
             For X = 1 To (3000000)
             Next
         Next
